@@ -1,0 +1,6 @@
+''' <summary>
+''' All setup, including the video address, is in InitializeComponent.
+''' </summary>
+Public Class trailervb
+
+End Class
